@@ -461,8 +461,8 @@ Partial Public Class CommonImpementation
 
 #Region "Common Procedures"
     Private Sub CommonLoad(Optional ByRef SuppressChange As Boolean = True)
-        Me.Text = Application.ProductName + " Version " + Application.ProductVersion.Substring(0, ProductVersion.IndexOf("."))
-        lblCopyright.Text = "Copyright © 2003-" + Application.ProductVersion.Substring(0, ProductVersion.IndexOf(".")) + " Fabrikam, Inc."
+        Me.Text = Application.ProductName + " Version " + Application.ProductVersion.Substring(0, Application.ProductVersion.IndexOf("."))
+        lblCopyright.Text = "Copyright © 2003-" + Application.ProductVersion.Substring(0, Application.ProductVersion.IndexOf(".")) + " Fabrikam, Inc."
 
         fixFonts(Me)
 
@@ -472,7 +472,8 @@ Partial Public Class CommonImpementation
         cmd = Microsoft.VisualBasic.Command()
 
         ' Any command-line text means the program runs without showing the form. The block at the
-        ' next If always ends in Application.Exit, even after an error message.
+        ' next If always ends the program, even after an error message: End, since Mono's message
+        ' loop fails on a form that Application.Exit closes while it loads.
         If cmd <> "" Then
             Me.Visible = False
             Me.ShowInTaskbar = False
@@ -642,7 +643,7 @@ Partial Public Class CommonImpementation
             Catch e As Exception
                 MsgBox(e.Message)
             End Try
-            System.Windows.Forms.Application.Exit()
+            End
         End If
 
         ToolTip1.AutomaticDelay = 1500
@@ -831,7 +832,7 @@ Partial Public Class CommonImpementation
                         strSaveFileName = Mid(txtDataToEncode.Text, 1, 60)
                         LastSaveExtension = saveFileDialog1.FilterIndex
 
-                        strExtension = Path.GetDirectoryName(SaveFile)
+                        strExtension = Path.GetDirectoryName(Path.GetFullPath(SaveFile))
                         DestinationDirectory = strExtension
 
                         saveFileDialog1.InitialDirectory = DestinationDirectory

@@ -6,6 +6,14 @@ Imports IDAutomation.Windows.Forms.Maxicode
 Public Class MaxicodeSpecific
     Inherits CommonImpementation
 
+    ''' <summary>
+    ''' Windows Forms needs a single-threaded apartment for dialogs and the clipboard.
+    ''' </summary>
+    <STAThread()> _
+    Public Shared Sub Main()
+        Application.Run(My.Forms.MaxicodeSpecific)
+    End Sub
+
 #Region "Methods"
 
     Private Sub cboEncodingMode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboEncodingMode.SelectedIndexChanged

@@ -12,7 +12,7 @@ Public Class frmAbout
 
 	Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		lblBarHeight.Text = Application.ProductName
-		Label1.Text = "Version " & Application.ProductVersion.Substring(0, Me.ProductVersion.IndexOf(".") + 2)
+		Label1.Text = "Version " & Application.ProductVersion.Substring(0, Application.ProductVersion.IndexOf(".") + 2)
 	End Sub
 
 	Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
