@@ -27,29 +27,15 @@ Namespace IDAutomation.Windows.Forms.AztecBarcode
     End Enum
 
     Public Class AztecBarcode
-        Inherits MatrixBarcodeControl
+        Inherits MatrixBarcodeControl(Of Resolutions, RotationAngles)
 
         ''' <summary>Percent of the symbol for error correction; 0 takes ZXing's default.</summary>
         Public Property ErrorCorrectionLevel As Integer
-        Public Property Resolution As Resolutions
-        Public Property RotationAngle As RotationAngles
         ' Held and read back: ZXing has no counterpart for them.
         Public Property EncodingMode As EncodingModes
         Public Property MessageAppend As String = ""
         Public Property NumberOfSymbols As Integer = 1
         Public Property readerInitialization As Boolean
-
-        Friend Overrides ReadOnly Property CustomResolution As Boolean
-            Get
-                Return Resolution = Resolutions.Custom
-            End Get
-        End Property
-
-        Friend Overrides ReadOnly Property RotationDegrees As Integer
-            Get
-                Return RotationAngle
-            End Get
-        End Property
 
         Friend Overrides Function Encode(ByVal data As String) As BitMatrix
             Dim hints As New Dictionary(Of EncodeHintType, Object) From {{EncodeHintType.CHARACTER_SET, "ISO-8859-1"}}

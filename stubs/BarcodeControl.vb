@@ -33,8 +33,10 @@ Namespace IDAutomation.Windows.Forms
 
     ''' <summary>
     ''' The image of a symbol: the data, the captions above and below it, colours, resolution and rotation.
+    ''' Each control names its own Resolutions, whose Custom takes ResolutionCustomDPI, and its own
+    ''' RotationAngles, whose values are the degrees.
     ''' </summary>
-    Public MustInherit Class BarcodeControl
+    Public MustInherit Class BarcodeControl(Of TResolution As Structure, TRotation As Structure)
         Inherits Control
 
         Private Const PerInch As Single = 2540
@@ -54,6 +56,8 @@ Namespace IDAutomation.Windows.Forms
         Public Property CaptionFontAbove As Font = New Font("Times New Roman", 10, GraphicsUnit.Pixel)
         Public Property CaptionFontBelow As Font = New Font("Times New Roman", 10, GraphicsUnit.Pixel)
         Public Property OneBitPerPixelImage As Boolean
+        Public Property Resolution As TResolution
+        Public Property RotationAngle As TRotation
         Public Property ResolutionCustomDPI As Single = 96
         ' Held only: they steer the painting of the hidden control itself.
         Public Property DoPaint As Boolean = True
@@ -77,8 +81,6 @@ Namespace IDAutomation.Windows.Forms
         ''' Adds the symbol with its quiet zone, from 0, 0, and returns its size; pixel as in Compose.
         ''' </summary>
         Friend MustOverride Function AddSymbol(ByVal patches As List(Of Patch), ByVal pixel As Single) As SizeF
-        Friend MustOverride ReadOnly Property CustomResolution As Boolean
-        Friend MustOverride ReadOnly Property RotationDegrees As Integer
 
         ''' <summary>
         ''' With ApplyTilde, "~" and three digits stand for the character with that code: "~065" is "A".
@@ -90,7 +92,7 @@ Namespace IDAutomation.Windows.Forms
 
         Private ReadOnly Property Dpi As Single
             Get
-                Return If(CustomResolution AndAlso ResolutionCustomDPI > 0, ResolutionCustomDPI, 96)
+                Return If(Resolution.ToString() = "Custom" AndAlso ResolutionCustomDPI > 0, ResolutionCustomDPI, 96)
             End Get
         End Property
 
@@ -114,7 +116,7 @@ Namespace IDAutomation.Windows.Forms
 
             patches.Insert(0, Patch.Box(0, 0, width, top, BackColor))
             size = New SizeF(width, top)
-            Dim turn As Integer = RotationDegrees
+            Dim turn As Integer = Convert.ToInt32(RotationAngle)
             For Each p As Patch In patches
                 For i As Integer = 0 To p.Points.Length - 1
                     Dim x As Single = p.Points(i).X, y As Single = p.Points(i).Y
@@ -256,17 +258,17 @@ Namespace IDAutomation.Windows.Forms
         Public Sub PaintOnGraphics(ByVal g As Graphics, ByVal x As Single, ByVal y As Single)
             Dim size As SizeF
             Dim patches As List(Of Patch) = Compose(size)
-            Dim perInch As Single
+            Dim pageUnitsPerInch As Single
             Select Case g.PageUnit
-                Case GraphicsUnit.Millimeter : perInch = 25.4
-                Case GraphicsUnit.Inch : perInch = 1
-                Case GraphicsUnit.Point : perInch = 72
-                Case GraphicsUnit.Document : perInch = 300
-                Case Else : perInch = g.DpiX
+                Case GraphicsUnit.Millimeter : pageUnitsPerInch = 25.4
+                Case GraphicsUnit.Inch : pageUnitsPerInch = 1
+                Case GraphicsUnit.Point : pageUnitsPerInch = 72
+                Case GraphicsUnit.Document : pageUnitsPerInch = 300
+                Case Else : pageUnitsPerInch = g.DpiX
             End Select
             Dim state As GraphicsState = g.Save()
             g.TranslateTransform(x, y)
-            g.ScaleTransform(perInch / g.PageScale / BarcodeControl.PerInch, perInch / g.PageScale / BarcodeControl.PerInch)
+            g.ScaleTransform(pageUnitsPerInch / g.PageScale / PerInch, pageUnitsPerInch / g.PageScale / PerInch)
             Fill(g, patches)
             g.Restore(state)
         End Sub
@@ -329,7 +331,7 @@ Namespace IDAutomation.Windows.Forms
         Private Function EmfBytes() As Byte()
             Dim size As SizeF
             Dim patches As List(Of Patch) = Compose(size)
-            Dim unit As Single = BarcodeControl.Unit(size)
+            Dim unitSize As Single = Unit(size)
             Dim stream As New MemoryStream
             Dim w As New BinaryWriter(stream)
             Dim records As Integer = 0
@@ -340,7 +342,7 @@ Namespace IDAutomation.Windows.Forms
                              Next
                              records += 1
                          End Sub
-            Dim scale As Integer = BitConverter.ToInt32(BitConverter.GetBytes(unit * 96 / PerInch), 0)
+            Dim scale As Integer = BitConverter.ToInt32(BitConverter.GetBytes(unitSize * 96 / PerInch), 0)
             ' EMR_HEADER: bounds in pixels, frame in hundredths of a millimetre, signature, version, bytes,
             ' records, handles, reserved, description, palette, device 480 pixels in 127 mm, pixel format.
             record(1, {0, 0, CInt(size.Width * 96 / PerInch), CInt(size.Height * 96 / PerInch), 0, 0, CInt(size.Width), CInt(size.Height),
@@ -350,9 +352,9 @@ Namespace IDAutomation.Windows.Forms
             For Each p As Patch In patches
                 record(39, {1, 0, ColorRef(p.Color), 0})      ' EMR_CREATEBRUSHINDIRECT
                 record(37, {1})
-                Dim values As New List(Of Integer)(From n In p.Bounds() Select CInt(n / unit))
+                Dim values As New List(Of Integer)(From n In p.Bounds() Select CInt(n / unitSize))
                 values.Add(p.Points.Length)
-                values.AddRange(From q In p.Points Select (CInt(q.X / unit) And &HFFFF) Or (CInt(q.Y / unit) << 16))
+                values.AddRange(From q In p.Points Select (CInt(q.X / unitSize) And &HFFFF) Or (CInt(q.Y / unitSize) << 16))
                 record(86, values.ToArray())                  ' EMR_POLYGON16
                 record(40, {1})                               ' EMR_DELETEOBJECT
             Next
@@ -367,8 +369,8 @@ Namespace IDAutomation.Windows.Forms
         Private Function WmfBytes() As Byte()
             Dim size As SizeF
             Dim patches As List(Of Patch) = Compose(size)
-            Dim perInch As Integer = CInt(Math.Min(1440, Math.Floor(32000 * BarcodeControl.PerInch / Math.Max(1, Math.Max(size.Width, size.Height)))))
-            Dim scale As Single = perInch / BarcodeControl.PerInch
+            Dim unitsPerInch As Integer = CInt(Math.Min(1440, Math.Floor(32000 * PerInch / Math.Max(1, Math.Max(size.Width, size.Height)))))
+            Dim scale As Single = unitsPerInch / PerInch
             Dim words As New List(Of Integer)
             Dim largest As Integer = 0
             Dim record = Sub(func As Integer, values As Integer())
@@ -394,7 +396,7 @@ Namespace IDAutomation.Windows.Forms
             Next
             record(0, {})                                     ' META_EOF
             ' Placeable header: key, handle, bounding box, units per inch, reserved, then its checksum.
-            Dim header As New List(Of Integer) From {&HCDD7, &H9AC6, 0, 0, 0, width, height, perInch, 0, 0}
+            Dim header As New List(Of Integer) From {&HCDD7, &H9AC6, 0, 0, 0, width, height, unitsPerInch, 0, 0}
             header.Add(header.Aggregate(Function(a, b) a Xor b))
             ' Metafile header: type, header size, version, size in words, objects, largest record, parameters.
             header.AddRange({1, 9, &H300, (words.Count + 9) And &HFFFF, (words.Count + 9) >> 16, 2, largest And &HFFFF, largest >> 16, 0})

@@ -65,24 +65,10 @@ Namespace IDAutomation.Windows.Forms.DataMatrixBarcode
     End Enum
 
     Public Class DataMatrixBarcode
-        Inherits MatrixBarcodeControl
+        Inherits MatrixBarcodeControl(Of Resolutions, RotationAngles)
 
         Public Property EncodingMode As EncodingModes = EncodingModes.AUTO
         Public Property PreferredFormat As PreferredFormats
-        Public Property Resolution As Resolutions
-        Public Property RotationAngle As RotationAngles
-
-        Friend Overrides ReadOnly Property CustomResolution As Boolean
-            Get
-                Return Resolution = Resolutions.Custom
-            End Get
-        End Property
-
-        Friend Overrides ReadOnly Property RotationDegrees As Integer
-            Get
-                Return RotationAngle
-            End Get
-        End Property
 
         ''' <summary>
         ''' The encoding mode is ZXing's encodation to start in; AUTO leaves the choice to ZXing. A

@@ -7,8 +7,8 @@ Namespace IDAutomation.Windows.Forms
     ''' <summary>
     ''' A symbol of square modules, XDimensionCM wide, with LeftMarginCM and TopMarginCM of quiet zone.
     ''' </summary>
-    Public MustInherit Class MatrixBarcodeControl
-        Inherits BarcodeControl
+    Public MustInherit Class MatrixBarcodeControl(Of TResolution As Structure, TRotation As Structure)
+        Inherits BarcodeControl(Of TResolution, TRotation)
 
         Private mXDimensionCM As Single = 0.06
 

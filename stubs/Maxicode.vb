@@ -29,7 +29,7 @@ Namespace IDAutomation.Windows.Forms.Maxicode
     ''' bullseye of three dark rings, with a 1 mm quiet zone.
     ''' </summary>
     Public Class Maxicode
-        Inherits BarcodeControl
+        Inherits BarcodeControl(Of Resolutions, RotationAngles)
 
         ''' <summary>A hexagon's width across its flats, in hundredths of a millimetre.</summary>
         Private Const Pitch As Single = 1.11F * 2540 / 30
@@ -43,20 +43,6 @@ Namespace IDAutomation.Windows.Forms.Maxicode
         ' Held only: structured append, which the programs leave at one symbol.
         Public Property NumberOfCodes As Integer = 1
         Public Property PositionOfCode As Integer = 1
-        Public Property Resolution As Resolutions
-        Public Property RotationAngle As RotationAngles
-
-        Friend Overrides ReadOnly Property CustomResolution As Boolean
-            Get
-                Return Resolution = Resolutions.Custom
-            End Get
-        End Property
-
-        Friend Overrides ReadOnly Property RotationDegrees As Integer
-            Get
-                Return RotationAngle
-            End Get
-        End Property
 
         ''' <summary>
         ''' Odd rows sit half a hexagon to the right. The bullseye's centre is that of the area the

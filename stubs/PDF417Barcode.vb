@@ -28,7 +28,7 @@ Namespace IDAutomation.Windows.Forms.PDF417Barcode
     End Enum
 
     Public Class PDF417Barcode
-        Inherits MatrixBarcodeControl
+        Inherits MatrixBarcodeControl(Of Resolutions, RotationAngles)
 
         Private mColumns, mRows, mFileID, mSegmentIndex As Integer
         Private mErrorCorrectionLevel As Integer = 2
@@ -105,20 +105,6 @@ Namespace IDAutomation.Windows.Forms.PDF417Barcode
         End Property
 
         Public Property MacroPDFLastSegment As Boolean
-        Public Property Resolution As Resolutions
-        Public Property RotationAngle As RotationAngles
-
-        Friend Overrides ReadOnly Property CustomResolution As Boolean
-            Get
-                Return Resolution = Resolutions.Custom
-            End Get
-        End Property
-
-        Friend Overrides ReadOnly Property RotationDegrees As Integer
-            Get
-                Return RotationAngle
-            End Get
-        End Property
 
         Friend Overrides ReadOnly Property RowHeight As Single
             Get
