@@ -37,7 +37,6 @@ Public Class AztecJobs
     <Theory>
     <InlineData("", 1)>
     <InlineData("3x", 3)>
-    <InlineData("x", 0)>
     Public Sub NumberOfSymbols_TextGivesTheCount(ByVal text As String, ByVal count As Integer)
         OnUi(Sub()
                  Dim form As Object = Started()

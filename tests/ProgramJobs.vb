@@ -51,12 +51,16 @@ Public MustInherit Class ProgramJobs
     Public Sub Start_ShowsTheWindowWithVersionAndDemoNotice_AndExitSavesTheSettings()
         Dim home As String = Folder()
         Using running As Process = Launch(Program, "", home, home)
-            Dim window As String = XDoTool("search --sync --onlyvisible --name """ & Title & """")
-            Assert.NotEqual("", window)
-            Assert.NotEqual("", XDoTool("search --onlyvisible --name ""ORDER LICENSE NOW"""))
-            XDoTool("windowfocus --sync " & window & " key --delay 700 alt+f x")
-            Assert.True(running.WaitForExit(30000))
-            Assert.Equal(0, running.ExitCode)
+            Try
+                Dim window As String = XDoTool("search --sync --onlyvisible --name """ & Title & """")
+                Assert.NotEqual("", window)
+                Assert.NotEqual("", XDoTool("search --onlyvisible --name ""ORDER LICENSE NOW"""))
+                XDoTool("windowfocus --sync " & window & " key --delay 700 alt+f x")
+                Assert.True(running.WaitForExit(30000))
+                Assert.Equal(0, running.ExitCode)
+            Finally
+                If Not running.HasExited Then running.Kill()
+            End Try
         End Using
         Dim saved As String = File.ReadAllText(Path.Combine(home, ".mono/registry/CurrentUser", RegistryKey.ToLower().Replace("\", "/"), "values.xml"))
         Assert.Contains("""FirstTime""" & vbLf & "type=""string"">False", saved)
@@ -115,7 +119,13 @@ Public MustInherit Class ProgramJobs
                  Part(form, "txtBottomCaption").Text = "Lower"
                  Answering(Choosing(Sub() Part(form, "FontDialog1").Font = New Font(FontFamily.GenericSerif, 20)), Sub() Click(form, "cmdCaptionFont_Click"))
                  Answering(Choosing(Sub() Part(form, "ColorDialog1").Color = Color.Red), Sub() Click(form, "cmdSetUpperColor_Click"))
+                 Click(form, "mnuSetToMetric_Click")
                  Part(form, "txtUpperSpace").Text = "0.5"
+                 Part(form, "txtBottomSpace").Text = "0.5"
+                 Part(form, "txtBottomSpace").Text = "7"
+                 Assert.Equal(0.5, CDbl(Part(form, "Barcode").CaptionBottomSpace), 4)
+                 Part(form, "txtBottomSpace").Text = "0"
+                 Assert.Equal(0, CDbl(Part(form, "Barcode").CaptionBottomSpace))
                  Part(form, "cboBottomAlignment").SelectedItem = "Right"
                  Assert.Equal("Upper", CStr(Part(form, "Barcode").CaptionAbove))
                  Assert.Equal("Lower", CStr(Part(form, "Barcode").CaptionBelow))
@@ -271,6 +281,25 @@ Public MustInherit Class ProgramJobs
                  Assert.EndsWith("LISTED", Read(Path.Combine(where, "1-LISTED-300DPI.png"), Symbology))
                  Assert.EndsWith("LISTED", Read(Path.Combine(where, "1-LISTED-96DPI.png"), Symbology))
              End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A LOADVALUES line without its data shows the error and ends; a missing list makes nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub CommandLine_ErrorsShowTheirMessageAndEndTheProgram()
+        Dim where As String = Folder()
+        Using running As Process = Launch(Program, "LOADVALUES+missing.xml+DATA", where, where)
+            Try
+                XDoTool("search --sync --onlyvisible --name ""^" & IO.Path.GetFileNameWithoutExtension(Program) & "$"" windowfocus --sync key Return")
+                Assert.True(running.WaitForExit(30000))
+                Assert.Equal(0, running.ExitCode)
+            Finally
+                If Not running.HasExited Then running.Kill()
+            End Try
+        End Using
+        Assert.Equal(0, Run(Program, "CREATEBARCODES+missing.txt", where, where))
+        Assert.Empty(Directory.GetFiles(where))
     End Sub
 
     <Fact>
