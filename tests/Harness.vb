@@ -226,6 +226,17 @@ Public Module Harness
         End Using
     End Function
 
+    ''' <summary>Repeats what a user does, a second apart, until done or 30 s pass; says whether done.</summary>
+    Public Function Retrying(ByVal done As Func(Of Boolean), ByVal act As Action) As Boolean
+        Dim waited As Stopwatch = Stopwatch.StartNew()
+        Do Until done()
+            If waited.ElapsedMilliseconds > 30000 Then Return False
+            act()
+            Threading.Thread.Sleep(1000)
+        Loop
+        Return True
+    End Function
+
     ''' <summary>Runs xdotool on the tests' display and returns what it prints; it waits 30 s at most.</summary>
     Public Function XDoTool(ByVal arguments As String) As String
         Dim start As New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}

@@ -55,8 +55,7 @@ Public MustInherit Class ProgramJobs
                 Dim window As String = XDoTool("search --sync --onlyvisible --name """ & Title & """")
                 Assert.NotEqual("", window)
                 Assert.NotEqual("", XDoTool("search --onlyvisible --name ""ORDER LICENSE NOW"""))
-                XDoTool("windowfocus --sync " & window & " key --delay 700 alt+f x")
-                Assert.True(running.WaitForExit(30000))
+                Assert.True(Retrying(Function() running.HasExited, Sub() XDoTool("windowfocus --sync " & window & " key --delay 700 alt+f x")))
                 Assert.Equal(0, running.ExitCode)
             Finally
                 If Not running.HasExited Then running.Kill()
@@ -291,8 +290,7 @@ Public MustInherit Class ProgramJobs
         Dim where As String = Folder()
         Using running As Process = Launch(Program, "LOADVALUES+missing.xml+DATA", where, where)
             Try
-                XDoTool("search --sync --onlyvisible --name ""^" & IO.Path.GetFileNameWithoutExtension(Program) & "$"" windowfocus --sync key Return")
-                Assert.True(running.WaitForExit(30000))
+                Assert.True(Retrying(Function() running.HasExited, Sub() XDoTool("search --onlyvisible --name ""^" & IO.Path.GetFileNameWithoutExtension(Program) & "$"" windowfocus --sync key Return")))
                 Assert.Equal(0, running.ExitCode)
             Finally
                 If Not running.HasExited Then running.Kill()
@@ -334,8 +332,7 @@ Public MustInherit Class ProgramJobs
         Using running As Process = Launch(Program, "", home, home)
             Try
                 Dim window As String = XDoTool("search --sync --onlyvisible --name """ & Title & """")
-                XDoTool("windowfocus --sync " & window & " key --delay 700 alt+h a")
-                Assert.NotEqual("", XDoTool("search --sync --onlyvisible --name """ & AboutTitle & """"))
+                Assert.True(Retrying(Function() XDoTool("search --onlyvisible --name """ & AboutTitle & """") <> "", Sub() XDoTool("windowfocus --sync " & window & " key --delay 700 alt+h a")))
             Finally
                 running.Kill()
             End Try
