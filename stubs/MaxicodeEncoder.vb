@@ -1,5 +1,4 @@
 ' This file is part of the stand-in for the barcode control library (outside code that can't be had); it encodes MaxiCode symbols by its own code, after ISO/IEC 16023.
-Imports System.Collections.Generic
 
 Namespace IDAutomation.Windows.Forms.Maxicode
 
