@@ -303,7 +303,7 @@ Namespace IDAutomation.Windows.Forms
                 For y As Integer = 0 To source.Height - 1
                     Array.Clear(row, 0, row.Length)
                     For x As Integer = 0 To source.Width - 1
-                        If source.GetPixel(x, y).GetBrightness() >= 0.5 Then row(x \ 8) = row(x \ 8) Or CByte(&H80 >> (x Mod 8))
+                        If source.GetPixel(x, y).GetBrightness() > 0.5 Then row(x \ 8) = row(x \ 8) Or CByte(&H80 >> (x Mod 8))
                     Next
                     Marshal.Copy(row, 0, bits.Scan0 + y * bits.Stride, row.Length)
                 Next
