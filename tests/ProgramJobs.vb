@@ -55,6 +55,8 @@ Public MustInherit Class ProgramJobs
                 Dim window As String = XDoTool("search --sync --onlyvisible --name """ & Title & """")
                 Assert.NotEqual("", window)
                 Assert.NotEqual("", XDoTool("search --onlyvisible --name ""ORDER LICENSE NOW"""))
+                ' Ctrl+X in the data box cuts its text and leaves the program running: pasted twice, the data is saved doubled.
+                XDoTool("windowfocus --sync " & window & " search --sync --onlyvisible --name ""^Data [tT]o Encode in Barcode$"" mousemove --window %1 40 40 click 1 key --delay 300 End shift+Home ctrl+x ctrl+v ctrl+v")
                 Assert.True(Retrying(Function() running.HasExited, Sub() XDoTool("windowfocus --sync " & window & " key --delay 700 alt+f x")))
                 Assert.Equal(0, running.ExitCode)
             Finally
@@ -63,6 +65,7 @@ Public MustInherit Class ProgramJobs
         End Using
         Dim saved As String = File.ReadAllText(Path.Combine(home, ".mono/registry/CurrentUser", RegistryKey.ToLower().Replace("\", "/"), "values.xml"))
         Assert.Contains("""FirstTime""" & vbLf & "type=""string"">False", saved)
+        Assert.Matches("""DataToEncode""\ntype=""string"">(.+)\1</value>", saved)
     End Sub
 
     <Fact>

@@ -1272,7 +1272,7 @@ Partial Class Form1
         'mnuExit
         '
         Me.mnuExit.Index = 6
-        Me.mnuExit.Shortcut = System.Windows.Forms.Shortcut.CtrlX
+        Me.mnuExit.Shortcut = System.Windows.Forms.Shortcut.CtrlQ
         Me.mnuExit.Text = "E&xit"
         '
         'mnuEdit
@@ -1295,7 +1295,7 @@ Partial Class Form1
         'mnuCopy
         '
         Me.mnuCopy.Index = 2
-        Me.mnuCopy.Shortcut = System.Windows.Forms.Shortcut.CtrlC
+        Me.mnuCopy.Shortcut = System.Windows.Forms.Shortcut.CtrlShiftC
         Me.mnuCopy.Text = "Copy Image To Clipboard"
         '
         'mnuHelp
