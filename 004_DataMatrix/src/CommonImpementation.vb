@@ -863,7 +863,7 @@ Partial Public Class CommonImpementation
                         saveFileDialog1 = New SaveFileDialog
 
                         strSaveFileName = Mid(txtDataToEncode.Text, 1, 60)
-                        LastSaveExtension = saveFileDialog1.FilterIndex
+                        saveFileDialog1.FilterIndex = LastSaveExtension
 
                         strExtension = Path.GetDirectoryName(Path.GetFullPath(SaveFile))
                         DestinationDirectory = strExtension
@@ -922,6 +922,7 @@ Partial Public Class CommonImpementation
                 End While
                 SR.Close()
             Catch
+                If Not (SR Is Nothing) Then SR.Close()
             End Try
         End If
         fileNumberCounter = 1
@@ -1520,11 +1521,13 @@ Partial Public Class CommonImpementation
         RegKey.SetValue("CaptionFontNameAbove", Barcode.CaptionFontAbove.Name)
         RegKey.SetValue("CaptionFontSizeAbove", Barcode.CaptionFontAbove.Size)
 
-        ' Save the form size and location
-        RegKey.SetValue("Height", Me.Height.ToString)
-        RegKey.SetValue("Width", Me.Width.ToString)
-        RegKey.SetValue("Top", Me.Top.ToString)
-        RegKey.SetValue("Left", Me.Left.ToString)
+        ' Save the form size and location, but not a minimized window's, which lies off the screen
+        If Me.WindowState <> FormWindowState.Minimized Then
+            RegKey.SetValue("Height", Me.Height.ToString)
+            RegKey.SetValue("Width", Me.Width.ToString)
+            RegKey.SetValue("Top", Me.Top.ToString)
+            RegKey.SetValue("Left", Me.Left.ToString)
+        End If
 
         ' Writing "False" here means the culture check in GetRegistryValues happens only on the
         ' first run.
