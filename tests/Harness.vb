@@ -237,14 +237,20 @@ Public Module Harness
         Return True
     End Function
 
-    ''' <summary>Runs xdotool on the tests' display and returns what it prints; it waits 30 s at most.</summary>
+    ''' <summary>
+    ''' Runs xdotool on the tests' display and returns what it prints; it waits 30 s at most. A search
+    ''' that a window closing under it ends with an X error is run again.
+    ''' </summary>
     Public Function XDoTool(ByVal arguments As String) As String
-        Dim start As New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using process As Process = Process.Start(start)
-            Dim output As Task(Of String) = process.StandardOutput.ReadToEndAsync()
-            If Not process.WaitForExit(30000) Then process.Kill()
-            Return output.Result.Trim()
-        End Using
+        Dim start As New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+        Do
+            Using process As Process = Process.Start(start)
+                Dim output As Task(Of String) = process.StandardOutput.ReadToEndAsync()
+                Dim errors As Task(Of String) = process.StandardError.ReadToEndAsync()
+                If Not process.WaitForExit(30000) Then process.Kill()
+                If Not (arguments.StartsWith("search ") AndAlso errors.Result.Contains("X Error")) Then Return output.Result.Trim()
+            End Using
+        Loop
     End Function
 
 End Module

@@ -56,7 +56,8 @@ Public MustInherit Class ProgramJobs
                 Assert.NotEqual("", window)
                 Assert.NotEqual("", XDoTool("search --onlyvisible --name ""ORDER LICENSE NOW"""))
                 ' Ctrl+X in the data box cuts its text and leaves the program running: pasted twice, the data is saved doubled.
-                XDoTool("windowfocus --sync " & window & " search --sync --onlyvisible --name ""^Data [tT]o Encode in Barcode$"" mousemove --window %1 40 40 click 1 key --delay 300 End shift+Home ctrl+x ctrl+v ctrl+v")
+                Dim label As String = XDoTool("search --sync --onlyvisible --name ""^Data [tT]o Encode in Barcode$""")
+                XDoTool("windowfocus --sync " & window & " mousemove --window " & label & " 40 40 click 1 key --delay 300 End shift+Home ctrl+x ctrl+v ctrl+v")
                 Assert.True(Retrying(Function() running.HasExited, Sub() XDoTool("windowfocus --sync " & window & " key --delay 700 alt+f x")))
                 Assert.Equal(0, running.ExitCode)
             Finally
@@ -338,6 +339,7 @@ Public MustInherit Class ProgramJobs
                 Assert.True(Retrying(Function() XDoTool("search --onlyvisible --name """ & AboutTitle & """") <> "", Sub() XDoTool("windowfocus --sync " & window & " key --delay 700 alt+h a")))
             Finally
                 running.Kill()
+                running.WaitForExit()
             End Try
         End Using
     End Sub
