@@ -301,6 +301,7 @@ Partial Public Class CommonImpementation
                 End If
                 prndoc.DocumentName = "Fabrikam Image Generator Printout"
 
+                RemoveHandler prndoc.PrintPage, AddressOf PrintDocumentOnPrintPage
                 AddHandler prndoc.PrintPage, AddressOf PrintDocumentOnPrintPage
                 prndoc.Print()
 
@@ -929,9 +930,9 @@ Partial Public Class CommonImpementation
 
         If SaveFile <> "" Then
 
+            Dim roomResNames As XmlTextReader = Nothing
             Try
                 Dim foo(17) As String
-                Dim roomResNames As XmlTextReader
                 roomResNames = New XmlTextReader(SaveFile)
                 ' With no resolver, the reader does not fetch external resources, such as a DTD,
                 ' that the file refers to.
@@ -1021,6 +1022,8 @@ Partial Public Class CommonImpementation
                 roomResNames.Close()
             Catch excp As XmlException
                 MessageBox.Show("Problem loading file:" + SaveFile)
+            Finally
+                If Not (roomResNames Is Nothing) Then roomResNames.Close()
             End Try
 
         End If
@@ -1189,7 +1192,8 @@ Partial Public Class CommonImpementation
         ' Creating the subkey under Software first ensures the second OpenSubKey finds the
         ' application key.
         RegKey = Registry.CurrentUser.OpenSubKey("Software", True)
-        RegKey.CreateSubKey(PartialSubKey)
+        RegKey.CreateSubKey(PartialSubKey).Close()
+        RegKey.Close()
         RegKey = Registry.CurrentUser.OpenSubKey(CompleteSubKey, True)
 
         ' Get DataToEncode
@@ -1400,7 +1404,8 @@ Partial Public Class CommonImpementation
 
         Dim RegKey As RegistryKey
         RegKey = Registry.CurrentUser.OpenSubKey("Software", True)
-        RegKey.CreateSubKey(PartialSubKey)
+        RegKey.CreateSubKey(PartialSubKey).Close()
+        RegKey.Close()
         RegKey = Registry.CurrentUser.OpenSubKey(CompleteSubKey, True)
 
         ' Set DataToEncode
