@@ -963,75 +963,74 @@ Partial Public Class CommonImpementation
 
         If SaveFile <> "" Then
 
-            Dim roomResNames As XmlTextReader = Nothing
+            Dim xmlReader As XmlTextReader = Nothing
             Try
-                Dim foo(17) As String
-                roomResNames = New XmlTextReader(SaveFile)
+                xmlReader = New XmlTextReader(SaveFile)
                 ' With no resolver, the reader does not fetch external resources, such as a DTD,
                 ' that the file refers to.
-                roomResNames.XmlResolver = Nothing
+                xmlReader.XmlResolver = Nothing
 
                 ' The loop relies on whitespace between elements, like the indented output of
                 ' SaveXMLFile. ReadElementString leaves the reader on the node after the element,
                 ' and the next Read moves past that node. With elements written back to back,
                 ' every second one would be passed over.
-                Do While (roomResNames.Read())
+                Do While (xmlReader.Read())
 
-                    Select Case roomResNames.Name
+                    Select Case xmlReader.Name
                         Case "ApplyTilde"
                             ' The text "True" or "False" written by SaveXMLFile converts back to
                             ' Boolean.
-                            ApplyTilde.Checked = roomResNames.ReadElementString("ApplyTilde")
+                            ApplyTilde.Checked = xmlReader.ReadElementString("ApplyTilde")
                         Case "BarColor"
                             ' Colours are stored as signed ARGB integers. For example, opaque
                             ' black is -16777216.
-                            Barcode.ForeColor = Color.FromArgb(roomResNames.ReadElementString("BarColor"))
+                            Barcode.ForeColor = Color.FromArgb(xmlReader.ReadElementString("BarColor"))
                         Case "BackColor"
-                            Barcode.BackColor = Color.FromArgb(roomResNames.ReadElementString("BackColor"))
+                            Barcode.BackColor = Color.FromArgb(xmlReader.ReadElementString("BackColor"))
                         Case "CaptionAbove"
-                            txtUpperCaption.Text = roomResNames.ReadElementString("CaptionAbove")
+                            txtUpperCaption.Text = xmlReader.ReadElementString("CaptionAbove")
                         Case "CaptionBelow"
-                            txtBottomCaption.Text = roomResNames.ReadElementString("CaptionBelow")
+                            txtBottomCaption.Text = xmlReader.ReadElementString("CaptionBelow")
                         Case "CaptionBottomAlignment"
-                            cboBottomAlignment.SelectedItem = roomResNames.ReadElementString("CaptionBottomAlignment")
+                            cboBottomAlignment.SelectedItem = xmlReader.ReadElementString("CaptionBottomAlignment")
                         Case "CaptionBottomColor"
-                            Barcode.CaptionBottomColor = Color.FromArgb(roomResNames.ReadElementString("CaptionBottomColor"))
+                            Barcode.CaptionBottomColor = Color.FromArgb(xmlReader.ReadElementString("CaptionBottomColor"))
                         Case "CaptionBottomSpace"
-                            txtBottomSpace.Text = roomResNames.ReadElementString("CaptionBottomSpace")
+                            txtBottomSpace.Text = xmlReader.ReadElementString("CaptionBottomSpace")
                         Case "CaptionTopAlignment"
-                            cboUpperAlignment.SelectedItem = roomResNames.ReadElementString("CaptionTopAlignment")
+                            cboUpperAlignment.SelectedItem = xmlReader.ReadElementString("CaptionTopAlignment")
                         Case "CaptionTopColor"
-                            Barcode.CaptionTopColor = Color.FromArgb(roomResNames.ReadElementString("CaptionTopColor"))
+                            Barcode.CaptionTopColor = Color.FromArgb(xmlReader.ReadElementString("CaptionTopColor"))
                         Case "CaptionTopSpace"
-                            txtUpperSpace.Text = roomResNames.ReadElementString("CaptionTopSpace")
+                            txtUpperSpace.Text = xmlReader.ReadElementString("CaptionTopSpace")
                         Case "DataToEncode"
-                            txtDataToEncode.Text = roomResNames.ReadElementString("DataToEncode")
+                            txtDataToEncode.Text = xmlReader.ReadElementString("DataToEncode")
                         Case "ImageResolution"
-                            txtImageDPI.Text = roomResNames.ReadElementString("ImageResolution")
+                            txtImageDPI.Text = xmlReader.ReadElementString("ImageResolution")
                             Barcode.Resolution = IDAutomation.Windows.Forms.DataMatrixBarcode.Resolutions.Custom
                             ' Custom resolution is selected whenever a DPI value is applied, as
                             ' everywhere else in this class.
                             Barcode.ResolutionCustomDPI = txtImageDPI.Text
                         Case "LastSaveDirectory"
-                            LastSaveDirectory = roomResNames.ReadElementString("LastSaveDirectory")
+                            LastSaveDirectory = xmlReader.ReadElementString("LastSaveDirectory")
                         Case "LastSaveExtension"
-                            LastSaveExtension = roomResNames.ReadElementString("LastSaveExtension")
+                            LastSaveExtension = xmlReader.ReadElementString("LastSaveExtension")
                         Case "Orientation"
-                            cboRotation.SelectedItem = roomResNames.ReadElementString("Orientation")
+                            cboRotation.SelectedItem = xmlReader.ReadElementString("Orientation")
                         Case "SetUnitInches"
-                            mnuSetToInches.Checked = roomResNames.ReadElementString("SetUnitInches")
+                            mnuSetToInches.Checked = xmlReader.ReadElementString("SetUnitInches")
                         Case "SetUnitMetric"
-                            mnuSetToMetric.Checked = roomResNames.ReadElementString("SetUnitMetric")
+                            mnuSetToMetric.Checked = xmlReader.ReadElementString("SetUnitMetric")
                         Case "Width"
-                            Barcode.Width = roomResNames.ReadElementString("Width")
+                            Barcode.Width = xmlReader.ReadElementString("Width")
                         Case "Top"
-                            Barcode.Top = roomResNames.ReadElementString("Top")
+                            Barcode.Top = xmlReader.ReadElementString("Top")
                         Case "Left"
-                            Barcode.Left = roomResNames.ReadElementString("Left")
+                            Barcode.Left = xmlReader.ReadElementString("Left")
                         Case "Height"
-                            Barcode.Height = roomResNames.ReadElementString("Height")
+                            Barcode.Height = xmlReader.ReadElementString("Height")
                         Case "Bitmap"
-                            If roomResNames.ReadElementString("Bitmap") Then
+                            If xmlReader.ReadElementString("Bitmap") Then
                                 optBitmap.Checked = True
                                 optIndMF.Checked = False
                             Else
@@ -1039,26 +1038,26 @@ Partial Public Class CommonImpementation
                                 optIndMF.Checked = True
                             End If
                         Case "EncodingMode"
-                            cboEncodingMode.SelectedItem = roomResNames.ReadElementString("EncodingMode")
+                            cboEncodingMode.SelectedItem = xmlReader.ReadElementString("EncodingMode")
                         Case "PreferredFormat"
-                            cboPreferredFormat.SelectedItem = roomResNames.ReadElementString("PreferredFormat")
+                            cboPreferredFormat.SelectedItem = xmlReader.ReadElementString("PreferredFormat")
                         Case "XDimensionCM"
-                            txtXCM.Text = roomResNames.ReadElementString("XDimensionCM")
+                            txtXCM.Text = xmlReader.ReadElementString("XDimensionCM")
                         Case "LeftMarginCM"
-                            txtLeftMargin.Text = roomResNames.ReadElementString("LeftMarginCM")
+                            txtLeftMargin.Text = xmlReader.ReadElementString("LeftMarginCM")
                         Case "TopMarginCM"
-                            txtTopMargin.Text = roomResNames.ReadElementString("TopMarginCM")
+                            txtTopMargin.Text = xmlReader.ReadElementString("TopMarginCM")
 
                     End Select
 
 
                 Loop
 
-                roomResNames.Close()
+                xmlReader.Close()
             Catch excp As XmlException
                 MessageBox.Show("Problem loading file:" + SaveFile)
             Finally
-                If Not (roomResNames Is Nothing) Then roomResNames.Close()
+                If Not (xmlReader Is Nothing) Then xmlReader.Close()
             End Try
 
         End If
@@ -1148,57 +1147,57 @@ Partial Public Class CommonImpementation
 
         If SaveFile <> "" Then
             Try
-                Dim roomResNames As XmlTextWriter
-                roomResNames = New XmlTextWriter(SaveFile, System.Text.Encoding.UTF8)
-                roomResNames.Formatting = Formatting.Indented
+                Dim xmlWriter As XmlTextWriter
+                xmlWriter = New XmlTextWriter(SaveFile, System.Text.Encoding.UTF8)
+                xmlWriter.Formatting = Formatting.Indented
 
                 ' Passing False writes standalone="no" in the XML declaration.
-                roomResNames.WriteStartDocument(False)
-                roomResNames.WriteStartElement("xmlfile")
-                roomResNames.WriteElementString("ApplyTilde", ApplyTilde.Checked)
+                xmlWriter.WriteStartDocument(False)
+                xmlWriter.WriteStartElement("xmlfile")
+                xmlWriter.WriteElementString("ApplyTilde", ApplyTilde.Checked)
 
-                roomResNames.WriteElementString("BarColor", Barcode.ForeColor.ToArgb)
-                roomResNames.WriteElementString("BackColor", Barcode.BackColor.ToArgb)
-                roomResNames.WriteElementString("CaptionAbove", txtUpperCaption.Text)
-                roomResNames.WriteElementString("CaptionBelow", txtBottomCaption.Text)
+                xmlWriter.WriteElementString("BarColor", Barcode.ForeColor.ToArgb)
+                xmlWriter.WriteElementString("BackColor", Barcode.BackColor.ToArgb)
+                xmlWriter.WriteElementString("CaptionAbove", txtUpperCaption.Text)
+                xmlWriter.WriteElementString("CaptionBelow", txtBottomCaption.Text)
 
-                roomResNames.WriteElementString("CaptionBottomAlignment", cboBottomAlignment.SelectedItem.ToString)
+                xmlWriter.WriteElementString("CaptionBottomAlignment", cboBottomAlignment.SelectedItem.ToString)
 
-                roomResNames.WriteElementString("CaptionBottomColor", Barcode.CaptionBottomColor.ToArgb)
-                roomResNames.WriteElementString("CaptionBottomSpace", txtBottomSpace.Text)
-                roomResNames.WriteElementString("CaptionTopAlignment", cboUpperAlignment.SelectedItem.ToString)
-                roomResNames.WriteElementString("CaptionTopColor", Barcode.CaptionTopColor.ToArgb)
-                roomResNames.WriteElementString("CaptionTopSpace", txtUpperSpace.Text)
-                roomResNames.WriteElementString("DataToEncode", txtDataToEncode.Text)
+                xmlWriter.WriteElementString("CaptionBottomColor", Barcode.CaptionBottomColor.ToArgb)
+                xmlWriter.WriteElementString("CaptionBottomSpace", txtBottomSpace.Text)
+                xmlWriter.WriteElementString("CaptionTopAlignment", cboUpperAlignment.SelectedItem.ToString)
+                xmlWriter.WriteElementString("CaptionTopColor", Barcode.CaptionTopColor.ToArgb)
+                xmlWriter.WriteElementString("CaptionTopSpace", txtUpperSpace.Text)
+                xmlWriter.WriteElementString("DataToEncode", txtDataToEncode.Text)
                 ' The resolution is taken from Barcode rather than from the text box.
-                roomResNames.WriteElementString("ImageResolution", Barcode.ResolutionCustomDPI)
-                roomResNames.WriteElementString("LastSaveDirectory", LastSaveDirectory)
-                roomResNames.WriteElementString("LastSaveExtension", LastSaveExtension)
-                roomResNames.WriteElementString("Orientation", cboRotation.SelectedItem)
-                roomResNames.WriteElementString("SetUnitInches", mnuSetToInches.Checked)
-                roomResNames.WriteElementString("SetUnitMetric", mnuSetToMetric.Checked)
+                xmlWriter.WriteElementString("ImageResolution", Barcode.ResolutionCustomDPI)
+                xmlWriter.WriteElementString("LastSaveDirectory", LastSaveDirectory)
+                xmlWriter.WriteElementString("LastSaveExtension", LastSaveExtension)
+                xmlWriter.WriteElementString("Orientation", cboRotation.SelectedItem)
+                xmlWriter.WriteElementString("SetUnitInches", mnuSetToInches.Checked)
+                xmlWriter.WriteElementString("SetUnitMetric", mnuSetToMetric.Checked)
 
-                roomResNames.WriteElementString("Width", Barcode.Width)
-                roomResNames.WriteElementString("Top", Barcode.Top)
-                roomResNames.WriteElementString("Left", Barcode.Left)
-                roomResNames.WriteElementString("Height", Barcode.Height)
+                xmlWriter.WriteElementString("Width", Barcode.Width)
+                xmlWriter.WriteElementString("Top", Barcode.Top)
+                xmlWriter.WriteElementString("Left", Barcode.Left)
+                xmlWriter.WriteElementString("Height", Barcode.Height)
 
                 ' Bitmap is True whenever the metafile option is not checked.
                 If optIndMF.Checked Then
-                    roomResNames.WriteElementString("Bitmap", False)
+                    xmlWriter.WriteElementString("Bitmap", False)
                 Else
-                    roomResNames.WriteElementString("Bitmap", True)
+                    xmlWriter.WriteElementString("Bitmap", True)
                 End If
 
-                roomResNames.WriteElementString("XDimensionCM", txtXCM.Text)
-                roomResNames.WriteElementString("LeftMarginCM", txtLeftMargin.Text)
-                roomResNames.WriteElementString("TopMarginCM", txtTopMargin.Text)
-                roomResNames.WriteElementString("EncodingMode", cboEncodingMode.SelectedItem)
-                roomResNames.WriteElementString("PreferredFormat", cboPreferredFormat.SelectedItem)
+                xmlWriter.WriteElementString("XDimensionCM", txtXCM.Text)
+                xmlWriter.WriteElementString("LeftMarginCM", txtLeftMargin.Text)
+                xmlWriter.WriteElementString("TopMarginCM", txtTopMargin.Text)
+                xmlWriter.WriteElementString("EncodingMode", cboEncodingMode.SelectedItem)
+                xmlWriter.WriteElementString("PreferredFormat", cboPreferredFormat.SelectedItem)
 
-                roomResNames.WriteEndElement()
-                roomResNames.Flush()
-                roomResNames.Close()
+                xmlWriter.WriteEndElement()
+                xmlWriter.Flush()
+                xmlWriter.Close()
             Catch
                 MessageBox.Show("An error occured while trying to save the file.  Please ensure the filename is properly formatted for the operating system.")
             End Try
