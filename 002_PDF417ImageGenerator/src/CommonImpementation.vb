@@ -783,10 +783,7 @@ Partial Public Class CommonImpementation
     ''' The preview always shows the metafile, whatever the clipboard option is.
     ''' </summary>
     Protected Function getImage()
-        Dim ImageMF As Image
-
-        ImageMF = Barcode.IndependentEMF
-        Return ImageMF
+        Return Barcode.IndependentEMF
     End Function
 
 
@@ -802,7 +799,6 @@ Partial Public Class CommonImpementation
         Dim fileNumberCounter As Integer
         Dim openFileDialog1 As New System.Windows.Forms.OpenFileDialog()
         fileNumberCounter = 1
-        Dim strExtension As String
         Dim line As String
         Dim SR As StreamReader
 
@@ -869,8 +865,7 @@ Partial Public Class CommonImpementation
                         strSaveFileName = Mid(txtDataToEncode.Text, 1, 60)
                         saveFileDialog1.FilterIndex = LastSaveExtension
 
-                        strExtension = Path.GetDirectoryName(Path.GetFullPath(SaveFile))
-                        DestinationDirectory = strExtension
+                        DestinationDirectory = Path.GetDirectoryName(Path.GetFullPath(SaveFile))
 
                         saveFileDialog1.InitialDirectory = DestinationDirectory
                         ' Images go to the directory of the text file, numbered from 1 in file
@@ -1243,9 +1238,8 @@ Partial Public Class CommonImpementation
         Dim strTemp As String
         Dim ComboBoxNum As Integer
         Dim StartingValue As String
-        Dim TempImage As Image
         Dim SetToInches As Boolean
-        Dim tmpDPI As Double
+        Dim tmpInches As Double
         Dim CaptionAboveFontName As String
         Dim CaptionAboveFontSize As Double
         Dim CaptionBelowFontName As String
@@ -1401,8 +1395,8 @@ Partial Public Class CommonImpementation
             Barcode.CaptionTopSpace = Val(strTemp)
         Else
             strTemp = ConvertCMtoInches(RegKey.GetValue("CaptionTopSpace", Barcode.CaptionTopSpace))
-            tmpDPI = Val(strTemp)
-            Barcode.CaptionTopSpace = Val(ConvertInchestoCM(Format(tmpDPI, "#.###").ToString))
+            tmpInches = Val(strTemp)
+            Barcode.CaptionTopSpace = Val(ConvertInchestoCM(Format(tmpInches, "#.###").ToString))
         End If
         txtUpperSpace.Text = strTemp
 
@@ -1411,8 +1405,8 @@ Partial Public Class CommonImpementation
             Barcode.CaptionBottomSpace = Val(strTemp)
         Else
             strTemp = ConvertCMtoInches(RegKey.GetValue("CaptionBottomSpace", Barcode.CaptionBottomSpace))
-            tmpDPI = Val(strTemp)
-            Barcode.CaptionBottomSpace = Val(ConvertInchestoCM(Format(tmpDPI, "#.###").ToString))
+            tmpInches = Val(strTemp)
+            Barcode.CaptionBottomSpace = Val(ConvertInchestoCM(Format(tmpInches, "#.###").ToString))
         End If
         txtBottomSpace.Text = strTemp
 
@@ -1473,9 +1467,7 @@ Partial Public Class CommonImpementation
         strTemp = RegKey.GetValue("SelectedTab", TabControl1.SelectedIndex)
         TabControl1.SelectedIndex = strTemp
 
-        TempImage = getImage()
-
-        PicBox.Image = TempImage
+        PicBox.Image = getImage()
 
         RegKey.Close()
 

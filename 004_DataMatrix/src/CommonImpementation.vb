@@ -780,10 +780,7 @@ Partial Public Class CommonImpementation
     ''' The preview always shows the metafile, whatever the clipboard option is.
     ''' </summary>
     Protected Function getImage()
-        Dim ImageMF As Image
-
-        ImageMF = Barcode.IndependentEMF
-        Return ImageMF
+        Return Barcode.IndependentEMF
     End Function
 
 
@@ -799,7 +796,6 @@ Partial Public Class CommonImpementation
         Dim fileNumberCounter As Integer
         Dim openFileDialog1 As New System.Windows.Forms.OpenFileDialog()
         fileNumberCounter = 1
-        Dim strExtension As String
         Dim line As String
         Dim SR As StreamReader
 
@@ -866,8 +862,7 @@ Partial Public Class CommonImpementation
                         strSaveFileName = Mid(txtDataToEncode.Text, 1, 60)
                         saveFileDialog1.FilterIndex = LastSaveExtension
 
-                        strExtension = Path.GetDirectoryName(Path.GetFullPath(SaveFile))
-                        DestinationDirectory = strExtension
+                        DestinationDirectory = Path.GetDirectoryName(Path.GetFullPath(SaveFile))
 
                         saveFileDialog1.InitialDirectory = DestinationDirectory
                         ' Images go to the directory of the text file, numbered from 1 in file
@@ -1216,9 +1211,8 @@ Partial Public Class CommonImpementation
         Dim strTemp As String
         Dim ComboBoxNum As Integer
         Dim StartingValue As String
-        Dim TempImage As Image
         Dim SetToInches As Boolean
-        Dim tmpDPI As Double
+        Dim tmpInches As Double
         Dim CaptionAboveFontName As String
         Dim CaptionAboveFontSize As Double
         Dim CaptionBelowFontName As String
@@ -1343,8 +1337,8 @@ Partial Public Class CommonImpementation
             Barcode.CaptionTopSpace = Val(strTemp)
         Else
             strTemp = ConvertCMtoInches(RegKey.GetValue("CaptionTopSpace", Barcode.CaptionTopSpace))
-            tmpDPI = Val(strTemp)
-            Barcode.CaptionTopSpace = Val(ConvertInchestoCM(Format(tmpDPI, "#.###").ToString))
+            tmpInches = Val(strTemp)
+            Barcode.CaptionTopSpace = Val(ConvertInchestoCM(Format(tmpInches, "#.###").ToString))
         End If
         txtUpperSpace.Text = strTemp
 
@@ -1353,8 +1347,8 @@ Partial Public Class CommonImpementation
             Barcode.CaptionBottomSpace = Val(strTemp)
         Else
             strTemp = ConvertCMtoInches(RegKey.GetValue("CaptionBottomSpace", Barcode.CaptionBottomSpace))
-            tmpDPI = Val(strTemp)
-            Barcode.CaptionBottomSpace = Val(ConvertInchestoCM(Format(tmpDPI, "#.###").ToString))
+            tmpInches = Val(strTemp)
+            Barcode.CaptionBottomSpace = Val(ConvertInchestoCM(Format(tmpInches, "#.###").ToString))
         End If
         txtBottomSpace.Text = strTemp
 
@@ -1415,9 +1409,7 @@ Partial Public Class CommonImpementation
         strTemp = RegKey.GetValue("SelectedTab", TabControl1.SelectedIndex)
         TabControl1.SelectedIndex = strTemp
 
-        TempImage = getImage()
-
-        PicBox.Image = TempImage
+        PicBox.Image = getImage()
 
         RegKey.Close()
 
