@@ -831,7 +831,7 @@ Partial Public Class CommonImpementation
                 ' character.
                 SR = New StreamReader(SaveFile, System.Text.Encoding.GetEncoding(28591))
 
-                Dim indata As Boolean = True
+                Dim isImageLine As Boolean = True
                 Dim strFileType As String = "GIF"
                 Dim strFileExtension As String = ".gif"
                 Dim fileImageType As System.Drawing.Imaging.ImageFormat
@@ -853,12 +853,12 @@ Partial Public Class CommonImpementation
                         ' must come before strSaveFileName is taken. Its TextChanged handler also
                         ' refreshes the preview.
                         txtDataToEncode.Text = Barcode.DataToEncode
-                        indata = False
+                        isImageLine = False
                     Else
-                        indata = True
+                        isImageLine = True
                     End If
 
-                    If indata = False Then  'this indicates printing of the image
+                    If isImageLine = False Then  'this indicates printing of the image
 
                         saveFileDialog1 = New SaveFileDialog
 
