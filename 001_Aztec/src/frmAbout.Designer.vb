@@ -15,7 +15,7 @@ Partial Class frmAbout
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents PictureBox1 As PictureBox
-    Friend WithEvents lblBarHeight As Label
+    Friend WithEvents lblProductName As Label
     Friend WithEvents Label1 As Label
     Friend WithEvents LinkLabel1 As LinkLabel
     Friend WithEvents Label2 As Label
@@ -26,7 +26,7 @@ Partial Class frmAbout
     Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmAbout))
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
-        Me.lblBarHeight = New System.Windows.Forms.Label
+        Me.lblProductName = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
         Me.Label2 = New System.Windows.Forms.Label
@@ -41,14 +41,14 @@ Partial Class frmAbout
         Me.PictureBox1.TabIndex = 20
         Me.PictureBox1.TabStop = False
         '
-        'lblBarHeight
+        'lblProductName
         '
-        Me.lblBarHeight.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBarHeight.Location = New System.Drawing.Point(7, 68)
-        Me.lblBarHeight.Name = "lblBarHeight"
-        Me.lblBarHeight.Size = New System.Drawing.Size(445, 23)
-        Me.lblBarHeight.TabIndex = 21
-        Me.lblBarHeight.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.lblProductName.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblProductName.Location = New System.Drawing.Point(7, 68)
+        Me.lblProductName.Name = "lblProductName"
+        Me.lblProductName.Size = New System.Drawing.Size(445, 23)
+        Me.lblProductName.TabIndex = 21
+        Me.lblProductName.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'Label1
         '
@@ -88,7 +88,7 @@ Partial Class frmAbout
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.LinkLabel1)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.lblBarHeight)
+        Me.Controls.Add(Me.lblProductName)
         Me.Controls.Add(Me.PictureBox1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False

@@ -2,7 +2,7 @@ Imports System.Diagnostics
 
 Public Class frmAbout
     Private Sub frmAbout_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.lblBarHeight.Text = Application.ProductName
+        Me.lblProductName.Text = Application.ProductName
         Me.Label1.Text = "Version " & (Application.ProductVersion.Substring(0, Application.ProductVersion.IndexOf(".") + 2))
 
     End Sub

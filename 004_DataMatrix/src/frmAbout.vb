@@ -11,7 +11,7 @@ Public Class frmAbout
     End Sub
 
 	Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-		lblBarHeight.Text = Application.ProductName
+		lblProductName.Text = Application.ProductName
 		Label1.Text = "Version " & Application.ProductVersion.Substring(0, Application.ProductVersion.IndexOf(".") + 2)
 	End Sub
 
