@@ -755,7 +755,7 @@ Partial Public Class CommonImpementation
         Dim tmpIN As Double
         Try
             tmpIN = (Val(inputCM) / 2.54)
-            outputIN = Format(tmpIN, "#.###").ToString
+            outputIN = Format(tmpIN, "#.###")
         Catch
             outputIN = inputCM
         End Try
@@ -770,7 +770,7 @@ Partial Public Class CommonImpementation
         Dim tmpCM As Double
         Try
             tmpCM = (Val(inputIN) * 2.54)
-            outputCM = Format(tmpCM, "#.###").ToString
+            outputCM = Format(tmpCM, "#.###")
         Catch
             outputCM = inputIN
         End Try
@@ -1396,7 +1396,7 @@ Partial Public Class CommonImpementation
         Else
             strTemp = ConvertCMtoInches(RegKey.GetValue("CaptionTopSpace", Barcode.CaptionTopSpace))
             tmpInches = Val(strTemp)
-            Barcode.CaptionTopSpace = Val(ConvertInchestoCM(Format(tmpInches, "#.###").ToString))
+            Barcode.CaptionTopSpace = Val(ConvertInchestoCM(Format(tmpInches, "#.###")))
         End If
         txtUpperSpace.Text = strTemp
 
@@ -1406,18 +1406,18 @@ Partial Public Class CommonImpementation
         Else
             strTemp = ConvertCMtoInches(RegKey.GetValue("CaptionBottomSpace", Barcode.CaptionBottomSpace))
             tmpInches = Val(strTemp)
-            Barcode.CaptionBottomSpace = Val(ConvertInchestoCM(Format(tmpInches, "#.###").ToString))
+            Barcode.CaptionBottomSpace = Val(ConvertInchestoCM(Format(tmpInches, "#.###")))
         End If
         txtBottomSpace.Text = strTemp
 
 
         ' SetRegistryValues stores "Left", "Center" or "Right". The default is the StringAlignment
         ' name, and of those names only "Center" matches an item.
-        strTemp = RegKey.GetValue("CaptionTopAlignment", CType(Barcode.CaptionTopAlignment, System.Drawing.StringAlignment).ToString)
+        strTemp = RegKey.GetValue("CaptionTopAlignment", Barcode.CaptionTopAlignment.ToString)
         ComboBoxNum = cboUpperAlignment.FindString(strTemp)
         cboUpperAlignment.SelectedIndex = ComboBoxNum
 
-        strTemp = RegKey.GetValue("CaptionBottomAlignment", CType(Barcode.CaptionBottomAlignment, System.Drawing.StringAlignment).ToString)
+        strTemp = RegKey.GetValue("CaptionBottomAlignment", Barcode.CaptionBottomAlignment.ToString)
         ComboBoxNum = cboBottomAlignment.FindString(strTemp)
         cboBottomAlignment.SelectedIndex = ComboBoxNum
 
@@ -1557,19 +1557,19 @@ Partial Public Class CommonImpementation
         RegKey.SetValue("CaptionBottomSpace", Barcode.CaptionBottomSpace)
         ' Alignments are stored as the combo texts so that FindString in GetRegistryValues matches
         ' them.
-        If CType(Barcode.CaptionTopAlignment, System.Drawing.StringAlignment).ToString = "Near" Then
+        If Barcode.CaptionTopAlignment.ToString = "Near" Then
             RegKey.SetValue("CaptionTopAlignment", "Left")
-        ElseIf CType(Barcode.CaptionTopAlignment, System.Drawing.StringAlignment).ToString = "Center" Then
+        ElseIf Barcode.CaptionTopAlignment.ToString = "Center" Then
             RegKey.SetValue("CaptionTopAlignment", "Center")
-        ElseIf CType(Barcode.CaptionTopAlignment, System.Drawing.StringAlignment).ToString = "Far" Then  'Right aligned
+        ElseIf Barcode.CaptionTopAlignment.ToString = "Far" Then  'Right aligned
             RegKey.SetValue("CaptionTopAlignment", "Right")
         End If
 
-        If CType(Barcode.CaptionBottomAlignment, System.Drawing.StringAlignment).ToString = "Near" Then
+        If Barcode.CaptionBottomAlignment.ToString = "Near" Then
             RegKey.SetValue("CaptionBottomAlignment", "Left")
-        ElseIf CType(Barcode.CaptionBottomAlignment, System.Drawing.StringAlignment).ToString = "Center" Then
+        ElseIf Barcode.CaptionBottomAlignment.ToString = "Center" Then
             RegKey.SetValue("CaptionBottomAlignment", "Center")
-        ElseIf CType(Barcode.CaptionBottomAlignment, System.Drawing.StringAlignment).ToString = "Far" Then  'Right aligned
+        ElseIf Barcode.CaptionBottomAlignment.ToString = "Far" Then  'Right aligned
             RegKey.SetValue("CaptionBottomAlignment", "Right")
         End If
 
