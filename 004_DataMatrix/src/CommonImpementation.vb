@@ -1048,7 +1048,6 @@ Partial Public Class CommonImpementation
 
                 Loop
 
-                xmlReader.Close()
             Catch excp As XmlException
                 MessageBox.Show("Problem loading file:" + SaveFile)
             Finally
